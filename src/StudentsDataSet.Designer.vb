@@ -694,3 +694,71 @@ Public Class StudentsDataSet
         End Property
     End Class
 End Class
+
+Namespace StudentsDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class DepartmentsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.Common.DbDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.Common.DbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Dim settings As Global.System.Configuration.ConnectionStringSettings = Global.System.Configuration.ConfigurationManager.ConnectionStrings("StudentsConnectionString")
+            Dim factory As Global.System.Data.Common.DbProviderFactory = Global.System.Data.Common.DbProviderFactories.GetFactory(settings.ProviderName)
+            Dim connection As Global.System.Data.Common.DbConnection = factory.CreateConnection
+            connection.ConnectionString = settings.ConnectionString
+            Me._adapter = factory.CreateDataAdapter
+            Me._adapter.SelectCommand = connection.CreateCommand
+            Me._adapter.SelectCommand.CommandText = "SELECT DepartmentID, DepartmentName, DepartmentNumber, DepartmentManager, DepartmentChairperson FROM Departments"
+            Dim builder As Global.System.Data.Common.DbCommandBuilder = factory.CreateCommandBuilder
+            builder.DataAdapter = Me._adapter
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function Fill(ByVal dataTable As StudentsDataSet.DepartmentsDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function Update(ByVal dataTable As StudentsDataSet.DepartmentsDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace
