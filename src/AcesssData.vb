@@ -1,8 +1,9 @@
 Public Class AcesssData
 
     Private Sub DepartmentsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DepartmentsBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit push the pending grid edit into the table, or Update would miss it.
+        ' The EndEdit calls push the pending grid edit into the table, or Update would miss it.
         Me.Validate()
+        Me.DepartmentsDataGridView.EndEdit()
         Me.DepartmentsBindingSource.EndEdit()
         Me.DepartmentsTableAdapter.Update(Me.StudentsDataSet.Departments)
 

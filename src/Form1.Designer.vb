@@ -180,6 +180,7 @@ Partial Class Form1
         '
         'DepartmentsDataGridView
         '
+        Me.DepartmentsDataGridView.AllowUserToAddRows = False
         Me.DepartmentsDataGridView.AutoGenerateColumns = False
         Me.DepartmentsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
         Me.DepartmentsDataGridView.DataSource = Me.DepartmentsBindingSource

@@ -2,7 +2,8 @@ Public Class Form1
 
     Private Sub DepartmentsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DepartmentsBindingNavigatorSaveItem.Click
         Me.Validate()
-        ' Commit the row still being edited, or Update misses its pending change.
+        ' Commit the cell and the row still being edited, or Update misses its pending change.
+        Me.DepartmentsDataGridView.EndEdit()
         Me.DepartmentsBindingSource.EndEdit()
         Me.DepartmentsTableAdapter.Update(Me.StudentsDataSet.Departments)
 
